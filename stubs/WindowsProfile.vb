@@ -6,7 +6,7 @@
 Public Module WindowsProfile
 
     'Nombre del valor en el registro, carpeta
-    Public ReadOnly Carpetas As String(,) = {
+    Private ReadOnly Carpetas As String(,) = {
         {"Personal", "Documents"}, {"My Pictures", "Pictures"}, {"My Music", "Music"},
         {"My Video", "Videos"}, {"Desktop", "Desktop"},
         {"{56784854-C6CB-462B-8169-88E350ACB882}", "Contacts"}, {"Favorites", "Favorites"},
