@@ -166,8 +166,8 @@ Public Class FormPrincipal
     End Sub
 
     ''' <summary>
-    ''' Each folder has its own Try, so a failure on one folder does not stop the others. Any
-    ''' exception is dropped, and its registry value has already been changed by writeDest.
+    ''' Each folder has its own Try, so a failure on one folder does not stop the others. A folder
+    ''' that fails to move gets back the registry value writeDest replaced, and its error is shown.
     ''' </summary>
     Private Sub moveDiretorios()
 
@@ -181,7 +181,9 @@ Public Class FormPrincipal
                 ' raise an exception.
                 My.Computer.FileSystem.MoveDirectory(documentosOrig, documentosDest, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
             End If
-        Catch
+        Catch ex As Exception
+            My.Computer.Registry.CurrentUser.CreateSubKey(clave).SetValue("Personal", documentosOrig, RegistryValueKind.ExpandString)
+            MsgBox(documentosOrig & vbCr & ex.Message)
 
         End Try
         ' The bar has Maximum 96 and Step 8, i.e. 12 steps. Each folder block advances it by one
@@ -192,7 +194,9 @@ Public Class FormPrincipal
             If (CheckImagenes.Checked AndAlso My.Computer.FileSystem.DirectoryExists(imagenesOrig) AndAlso Not imagenesOrig = imagenesDest) Then
                 My.Computer.FileSystem.MoveDirectory(imagenesOrig, imagenesDest, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
             End If
-        Catch
+        Catch ex As Exception
+            My.Computer.Registry.CurrentUser.CreateSubKey(clave).SetValue("My Pictures", imagenesOrig, RegistryValueKind.ExpandString)
+            MsgBox(imagenesOrig & vbCr & ex.Message)
 
         End Try
         ToolStripProgressBar1.PerformStep()
@@ -201,7 +205,9 @@ Public Class FormPrincipal
             If (CheckMusica.Checked AndAlso My.Computer.FileSystem.DirectoryExists(musicaOrig) AndAlso Not musicaOrig = musicaDest) Then
                 My.Computer.FileSystem.MoveDirectory(musicaOrig, musicaDest, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
             End If
-        Catch
+        Catch ex As Exception
+            My.Computer.Registry.CurrentUser.CreateSubKey(clave).SetValue("My Music", musicaOrig, RegistryValueKind.ExpandString)
+            MsgBox(musicaOrig & vbCr & ex.Message)
 
         End Try
         ToolStripProgressBar1.PerformStep()
@@ -210,7 +216,9 @@ Public Class FormPrincipal
             If (CheckVideos.Checked AndAlso My.Computer.FileSystem.DirectoryExists(videosOrig) AndAlso Not videosOrig = videosDest) Then
                 My.Computer.FileSystem.MoveDirectory(videosOrig, videosDest, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
             End If
-        Catch
+        Catch ex As Exception
+            My.Computer.Registry.CurrentUser.CreateSubKey(clave).SetValue("My Video", videosOrig, RegistryValueKind.ExpandString)
+            MsgBox(videosOrig & vbCr & ex.Message)
 
         End Try
         ToolStripProgressBar1.PerformStep()
@@ -219,7 +227,9 @@ Public Class FormPrincipal
             If (CheckEscritorio.Checked AndAlso My.Computer.FileSystem.DirectoryExists(escritorioOrig) AndAlso Not escritorioOrig = escritorioDest) Then
                 My.Computer.FileSystem.MoveDirectory(escritorioOrig, escritorioDest, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
             End If
-        Catch
+        Catch ex As Exception
+            My.Computer.Registry.CurrentUser.CreateSubKey(clave).SetValue("Desktop", escritorioOrig, RegistryValueKind.ExpandString)
+            MsgBox(escritorioOrig & vbCr & ex.Message)
 
         End Try
         ToolStripProgressBar1.PerformStep()
@@ -228,7 +238,9 @@ Public Class FormPrincipal
             If (CheckContactos.Checked AndAlso My.Computer.FileSystem.DirectoryExists(contactosOrig) AndAlso Not contactosOrig = contactosDest) Then
                 My.Computer.FileSystem.MoveDirectory(contactosOrig, contactosDest, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
             End If
-        Catch
+        Catch ex As Exception
+            My.Computer.Registry.CurrentUser.CreateSubKey(clave).SetValue("{56784854-C6CB-462B-8169-88E350ACB882}", contactosOrig, RegistryValueKind.ExpandString)
+            MsgBox(contactosOrig & vbCr & ex.Message)
 
         End Try
         ToolStripProgressBar1.PerformStep()
@@ -237,7 +249,9 @@ Public Class FormPrincipal
             If (CheckFavoritos.Checked AndAlso My.Computer.FileSystem.DirectoryExists(favoritosOrig) AndAlso Not favoritosOrig = favoritosDest) Then
                 My.Computer.FileSystem.MoveDirectory(favoritosOrig, favoritosDest, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
             End If
-        Catch
+        Catch ex As Exception
+            My.Computer.Registry.CurrentUser.CreateSubKey(clave).SetValue("Favorites", favoritosOrig, RegistryValueKind.ExpandString)
+            MsgBox(favoritosOrig & vbCr & ex.Message)
 
         End Try
         ToolStripProgressBar1.PerformStep()
@@ -246,7 +260,9 @@ Public Class FormPrincipal
             If (CheckVinculos.Checked AndAlso My.Computer.FileSystem.DirectoryExists(vinculosOrig) AndAlso Not vinculosOrig = vinculosDest) Then
                 My.Computer.FileSystem.MoveDirectory(vinculosOrig, vinculosDest, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
             End If
-        Catch
+        Catch ex As Exception
+            My.Computer.Registry.CurrentUser.CreateSubKey(clave).SetValue("{BFB9D5E0-C6A9-404C-B2B2-AE6DB6AF4968}", vinculosOrig, RegistryValueKind.ExpandString)
+            MsgBox(vinculosOrig & vbCr & ex.Message)
 
         End Try
         ToolStripProgressBar1.PerformStep()
@@ -255,7 +271,9 @@ Public Class FormPrincipal
             If (CheckDescargas.Checked AndAlso My.Computer.FileSystem.DirectoryExists(descargasOrig) AndAlso Not descargasOrig = descargasDest) Then
                 My.Computer.FileSystem.MoveDirectory(descargasOrig, descargasDest, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
             End If
-        Catch
+        Catch ex As Exception
+            My.Computer.Registry.CurrentUser.CreateSubKey(clave).SetValue("{374DE290-123F-4565-9164-39C4925E467B}", descargasOrig, RegistryValueKind.ExpandString)
+            MsgBox(descargasOrig & vbCr & ex.Message)
 
         End Try
         ToolStripProgressBar1.PerformStep()
@@ -264,7 +282,9 @@ Public Class FormPrincipal
             If (CheckPublic.Checked AndAlso My.Computer.FileSystem.DirectoryExists(publicOrig) AndAlso Not publicOrig = publicDest) Then
                 My.Computer.FileSystem.MoveDirectory(publicOrig, publicDest, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
             End If
-        Catch
+        Catch ex As Exception
+            My.Computer.Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows NT\CurrentVersion\ProfileList").SetValue("Public", publicOrig, RegistryValueKind.ExpandString)
+            MsgBox(publicOrig & vbCr & ex.Message)
 
         End Try
         ' Resets the bar after the last folder. It is not stepped for Public.

@@ -166,6 +166,24 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
+    Public Sub ApplyKeepsTheOldPathOfAFolderThatCannotMove()
+        WindowsProfile.Create(carpeta)
+        Dim documentos As String = Path.Combine(carpeta, "Documents")
+        Dim principal As FormPrincipal = Iniciar("Español")
+        principal.TextRuta.Text = documentos
+        principal.ButtonDeselectAll.PerformClick()
+        principal.CheckDocumentos.Checked = True
+        principal.CheckMusica.Checked = True
+        Dim vistos As List(Of String) = Mensajes(Sub() principal.ButtonApply.PerformClick())
+        Assert.Equal(2, vistos.Count)
+        Assert.StartsWith(documentos & vbCr, vistos(0))
+        Assert.Equal(documentos, Registry.CurrentUser.OpenSubKey(clave).GetValue("Personal"))
+        Assert.Equal(documentos & "\Music", Registry.CurrentUser.OpenSubKey(clave).GetValue("My Music"))
+        Assert.True(File.Exists(Path.Combine(documentos, "Documents.txt")))
+        Assert.True(File.Exists(Path.Combine(documentos, "Music", "Music.txt")))
+    End Sub
+
+    <Fact>
     Public Sub ExitClosesTheMainWindow()
         Dim principal As FormPrincipal = Iniciar("Español")
         principal.ButtonExit.PerformClick()
