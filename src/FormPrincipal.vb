@@ -293,16 +293,11 @@ Public Class FormPrincipal
     End Sub
 
     Private Sub ButtonApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonApply.Click
-        Dim flag As Boolean = False
-
         ' At least one box must be checked. Otherwise nothing is read, written or moved.
         If (CheckContactos.Checked OrElse CheckDescargas.Checked _
             OrElse CheckDocumentos.Checked OrElse CheckEscritorio.Checked _
             OrElse CheckFavoritos.Checked OrElse CheckImagenes.Checked OrElse CheckMusica.Checked _
             OrElse CheckPublic.Checked OrElse CheckVideos.Checked OrElse CheckVinculos.Checked) Then
-            flag = True
-        End If
-        If (flag) Then
             ' setOrig has to run before writeDest, because writeDest overwrites the same registry
             ' values. Read afterwards, each original would equal its destination and
             ' moveDiretorios would skip every move.
