@@ -148,19 +148,19 @@ Public Class FormPrincipal
             End If
             'Se habilitan los controles
             For Each Control As Object In GroupFolders.Controls
-                Control.Enabled = (True)
+                Control.Enabled = True
             Next
-            ButtonApply.Enabled = (True)
-            ButtonSelectAll.Enabled = (True)
-            ButtonDeselectAll.Enabled = (True)
+            ButtonApply.Enabled = True
+            ButtonSelectAll.Enabled = True
+            ButtonDeselectAll.Enabled = True
         Else
             'Se deshabilitan los controles
             For Each Control As Object In GroupFolders.Controls
-                Control.Enabled = (False)
+                Control.Enabled = False
             Next
-            ButtonApply.Enabled = (False)
-            ButtonSelectAll.Enabled = (False)
-            ButtonDeselectAll.Enabled = (False)
+            ButtonApply.Enabled = False
+            ButtonSelectAll.Enabled = False
+            ButtonDeselectAll.Enabled = False
         End If
 
     End Sub
